@@ -161,12 +161,12 @@ localerror:
 		' Val treats only a period as the decimal point and stops at the comma the key filter
 		' inserts, so "-2,5" reads as -2 and does not count as below -2.
 		If Val(Rumtemp.Text) < - 2 Then
-			VGT1.Text = "0.03"
-			VGT2.Text = "0.03"
-			VGT3.Text = "0.03"
-			VGT4.Text = "0.03"
-			VGT5.Text = "0.03"
-			VGT6.Text = "0.03"
+			VGT1.Text = "0,03"
+			VGT2.Text = "0,03"
+			VGT3.Text = "0,03"
+			VGT4.Text = "0,03"
+			VGT5.Text = "0,03"
+			VGT6.Text = "0,03"
 		End If
 		VGTForval = True
 	End Sub

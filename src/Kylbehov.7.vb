@@ -21,7 +21,7 @@ Partial Friend Class Kylbehov
         If Rumtemp.Text = "" Or Rumtemp.Text = "-," Or VGT1.Text = "" Or Omgvägg1.Text = "" Or Omgvägg1.Text = "-" Or Omgvägg1.Text = "-," Or Längd.Text = "" Or Höjd.Text = "" Or Rumtemp.Text = "-" Then Exit Sub
         ' Walls 1 and 2 use Längd × Höjd. Example: Omgvägg1 20, Rumtemp 2, VGT1 0.3, Längd 5, Höjd
         ' 3 gives 0.001 × 18 × 0.3 × 5 × 3 = 0.081.
-        QVägg1.Text = Format((0.001 * (Val(Omgvägg1.Text) - Val(Rumtemp.Text)) * Val(VGT1.Text) * Val(Längd.Text) * Val(Höjd.Text)), "#0.0##")
+        QVägg1.Text = Format((0.001 * (CDbl(Omgvägg1.Text) - CDbl(Rumtemp.Text)) * CDbl(VGT1.Text) * CDbl(Längd.Text) * CDbl(Höjd.Text)), "#0.0##")
         Exit Sub
 
 felet:
@@ -42,7 +42,7 @@ felet:
         Dim Feltext As String = ""
         On Error GoTo felet
         If Rumtemp.Text = "" Or Rumtemp.Text = "-," Or VGT2.Text = "" Or Omgvägg2.Text = "-" Or Omgvägg2.Text = "-," Or Omgvägg2.Text = "" Or Längd.Text = "" Or Höjd.Text = "" Or Rumtemp.Text = "-" Then Exit Sub
-        QVägg2.Text = Format((0.001 * (Val(Omgvägg2.Text) - Val(Rumtemp.Text)) * Val(VGT2.Text) * Val(Längd.Text) * Val(Höjd.Text)), "#0.###")
+        QVägg2.Text = Format((0.001 * (CDbl(Omgvägg2.Text) - CDbl(Rumtemp.Text)) * CDbl(VGT2.Text) * CDbl(Längd.Text) * CDbl(Höjd.Text)), "#0.###")
         Exit Sub
 
 felet:
@@ -63,7 +63,7 @@ felet:
         If Rumtemp.Text = "" Or Rumtemp.Text = "-," Or VGT3.Text = "" Or Omgvägg3.Text = "-" Or Omgvägg3.Text = "-," Or Omgvägg3.Text = "" Or Bredd.Text = "" Or Höjd.Text = "" Or Rumtemp.Text = "-" Then Exit Sub
         ' Walls 3 and 4 use Bredd × Höjd instead of Längd, so they follow the width and not the
         ' length.
-        QVägg3.Text = Format((0.001 * (Val(Omgvägg3.Text) - Val(Rumtemp.Text)) * Val(VGT3.Text) * Val(Höjd.Text) * Val(Bredd.Text)), "#0.###")
+        QVägg3.Text = Format((0.001 * (CDbl(Omgvägg3.Text) - CDbl(Rumtemp.Text)) * CDbl(VGT3.Text) * CDbl(Höjd.Text) * CDbl(Bredd.Text)), "#0.###")
         Exit Sub
 
 felet:
@@ -82,7 +82,7 @@ felet:
         On Error GoTo felet
         koll = Rumtemp.Text
         If Rumtemp.Text = "" Or Rumtemp.Text = "-," Or VGT4.Text = "" Or Omgvägg4.Text = "-" Or Omgvägg4.Text = "-," Or Omgvägg4.Text = "" Or Bredd.Text = "" Or Höjd.Text = "" Or Rumtemp.Text = "-" Then Exit Sub
-        QVägg4.Text = Format((0.001 * (Val(Omgvägg4.Text) - Val(Rumtemp.Text)) * Val(VGT4.Text) * Val(Höjd.Text) * Val(Bredd.Text)), "#0.###")
+        QVägg4.Text = Format((0.001 * (CDbl(Omgvägg4.Text) - CDbl(Rumtemp.Text)) * CDbl(VGT4.Text) * CDbl(Höjd.Text) * CDbl(Bredd.Text)), "#0.###")
 
         Exit Sub
 
@@ -173,13 +173,13 @@ felet:
         eventArgs.KeyChar = Convert.ToChar(KeyAscii)
     End Sub
     ''' <summary>
-    ''' Sums the four other loads. Val of an empty field gives 0, so a missing load counts as zero.
-    ''' Example: 0.05 + 0.4 + 1.2 + 0.27 = 1.92.
+    ''' Sums the four other loads. ToDoubleSafe of an empty field gives 0, so a missing load counts as
+    ''' zero. Example: 0,05 + 0,4 + 1,2 + 0,27 = 1,92.
     ''' </summary>
     Private Sub Övrigvärmeavg()
         Dim Feltext As String = ""
         On Error GoTo felet
-        Övrigvärme.Text = Format((Val(Belyseffekt.Text) + Val(Fläktmotorer.Text) + Val(Avfrostv.Text) + Val(Människor.Text)), "#0.0##")
+        Övrigvärme.Text = Format((StringsHelper.ToDoubleSafe(Belyseffekt.Text) + StringsHelper.ToDoubleSafe(Fläktmotorer.Text) + StringsHelper.ToDoubleSafe(Avfrostv.Text) + StringsHelper.ToDoubleSafe(Människor.Text)), "#0.0##")
         Exit Sub
 
 felet:

@@ -1334,17 +1334,17 @@ behandlaFel:
 			VGGT.Text = 1 / CDbl(Kvärde1.Text)
 		End If
 		
-		If Val(Kvärde2.Text) = 0 Or Kvärde2.Text = "" Then
+		If Kvärde2.Text = "" OrElse CDbl(Kvärde2.Text) = 0 Then
 		Else 
 			VGGT.Text = CDbl(VGGT.Text) + 1 / CDbl(Kvärde2.Text)
 		End If
 		
-		If Val(Kvärde3.Text) = 0 Or Kvärde3.Text = "" Then
+		If Kvärde3.Text = "" OrElse CDbl(Kvärde3.Text) = 0 Then
 		Else 
 			VGGT.Text = CDbl(VGGT.Text) + 1 / CDbl(Kvärde3.Text)
 		End If
 		
-		If Val(Kvärde4.Text) = 0 Or Kvärde4.Text = "" Then
+		If Kvärde4.Text = "" OrElse CDbl(Kvärde4.Text) = 0 Then
 		Else 
 			VGGT.Text = CDbl(VGGT.Text) + 1 / CDbl(Kvärde4.Text)
 		End If

@@ -8,3 +8,4 @@ Imports System.Reflection
 <Assembly: AssemblyTrademark("Kylbehov")>
 <Assembly: AssemblyVersion("3.0.0.0")>
 <Assembly: AssemblyFileVersion("3.0.0.0")>
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("Kylbehov.Tests")>

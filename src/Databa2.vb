@@ -128,7 +128,7 @@ Partial Friend Class Databa2
         ' ClearBeforeFill is True, so each Load replaces the table's rows instead of appending
         ' duplicates.
         Me.FysikaliskadataTableAdapter.Fill(Me.DBKylbDS.fysikaliskadata)
-        Me.FysikaliskadataBindingSource.Sort = "vara ASC"
+        Me.FysikaliskadataBindingSource.Sort = "Vara ASC"
         ' Centres the form on the primary screen. For example, a screen 1920 wide and a form 740
         ' wide give Left = (1920 - 740) / 2 = 590. CInt rounds a .5 result to the even integer.
         Me.Left = CInt((System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width - Me.Width) / 2)

@@ -145,7 +145,7 @@ Partial Class Databa1
 		Me.Vara2.Location = New System.Drawing.Point(280, 16)
 		Me.Vara2.Name = "Vara2"
 		Me.Vara2.Size = New System.Drawing.Size(104, 20)
-		Me.Vara2.TabIndex = 1
+		Me.Vara2.TabIndex = 4
 		Me.Vara2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
 		'
 		'Vara3
@@ -153,7 +153,7 @@ Partial Class Databa1
 		Me.Vara3.Location = New System.Drawing.Point(392, 16)
 		Me.Vara3.Name = "Vara3"
 		Me.Vara3.Size = New System.Drawing.Size(104, 20)
-		Me.Vara3.TabIndex = 2
+		Me.Vara3.TabIndex = 8
 		Me.Vara3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
 		'
 		'Vara4
@@ -161,7 +161,7 @@ Partial Class Databa1
 		Me.Vara4.Location = New System.Drawing.Point(504, 16)
 		Me.Vara4.Name = "Vara4"
 		Me.Vara4.Size = New System.Drawing.Size(104, 20)
-		Me.Vara4.TabIndex = 3
+		Me.Vara4.TabIndex = 12
 		Me.Vara4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
 		'
 		'Intemp1
@@ -169,7 +169,7 @@ Partial Class Databa1
 		Me.Intemp1.Location = New System.Drawing.Point(168, 48)
 		Me.Intemp1.Name = "Intemp1"
 		Me.Intemp1.Size = New System.Drawing.Size(104, 20)
-		Me.Intemp1.TabIndex = 4
+		Me.Intemp1.TabIndex = 1
 		'
 		'Intemp2
 		'
@@ -183,28 +183,28 @@ Partial Class Databa1
 		Me.Intemp3.Location = New System.Drawing.Point(392, 48)
 		Me.Intemp3.Name = "Intemp3"
 		Me.Intemp3.Size = New System.Drawing.Size(104, 20)
-		Me.Intemp3.TabIndex = 6
+		Me.Intemp3.TabIndex = 9
 		'
 		'Intemp4
 		'
 		Me.Intemp4.Location = New System.Drawing.Point(504, 48)
 		Me.Intemp4.Name = "Intemp4"
 		Me.Intemp4.Size = New System.Drawing.Size(104, 20)
-		Me.Intemp4.TabIndex = 7
+		Me.Intemp4.TabIndex = 13
 		'
 		'Nedtid1
 		'
 		Me.Nedtid1.Location = New System.Drawing.Point(168, 80)
 		Me.Nedtid1.Name = "Nedtid1"
 		Me.Nedtid1.Size = New System.Drawing.Size(104, 20)
-		Me.Nedtid1.TabIndex = 8
+		Me.Nedtid1.TabIndex = 2
 		'
 		'Nedtid2
 		'
 		Me.Nedtid2.Location = New System.Drawing.Point(280, 80)
 		Me.Nedtid2.Name = "Nedtid2"
 		Me.Nedtid2.Size = New System.Drawing.Size(104, 20)
-		Me.Nedtid2.TabIndex = 9
+		Me.Nedtid2.TabIndex = 6
 		'
 		'Nedtid3
 		'
@@ -218,28 +218,28 @@ Partial Class Databa1
 		Me.Nedtid4.Location = New System.Drawing.Point(504, 80)
 		Me.Nedtid4.Name = "Nedtid4"
 		Me.Nedtid4.Size = New System.Drawing.Size(104, 20)
-		Me.Nedtid4.TabIndex = 11
+		Me.Nedtid4.TabIndex = 14
 		'
 		'Invikt1
 		'
 		Me.Invikt1.Location = New System.Drawing.Point(168, 112)
 		Me.Invikt1.Name = "Invikt1"
 		Me.Invikt1.Size = New System.Drawing.Size(104, 20)
-		Me.Invikt1.TabIndex = 12
+		Me.Invikt1.TabIndex = 3
 		'
 		'Invikt2
 		'
 		Me.Invikt2.Location = New System.Drawing.Point(280, 112)
 		Me.Invikt2.Name = "Invikt2"
 		Me.Invikt2.Size = New System.Drawing.Size(104, 20)
-		Me.Invikt2.TabIndex = 13
+		Me.Invikt2.TabIndex = 7
 		'
 		'Invikt3
 		'
 		Me.Invikt3.Location = New System.Drawing.Point(392, 112)
 		Me.Invikt3.Name = "Invikt3"
 		Me.Invikt3.Size = New System.Drawing.Size(104, 20)
-		Me.Invikt3.TabIndex = 14
+		Me.Invikt3.TabIndex = 11
 		'
 		'Invikt4
 		'
@@ -460,7 +460,7 @@ Partial Class Databa1
 		'
 		Me.OK.Location = New System.Drawing.Point(392, 280)
 		Me.OK.Name = "OK"
-		Me.OK.Size = New System.Drawing.Size(73, 20)
+		Me.OK.Size = New System.Drawing.Size(73, 24)
 		Me.OK.TabIndex = 40
 		Me.OK.Text = "OK"
 		'
@@ -468,7 +468,7 @@ Partial Class Databa1
 		'
 		Me.Avsluta.Location = New System.Drawing.Point(480, 280)
 		Me.Avsluta.Name = "Avsluta"
-		Me.Avsluta.Size = New System.Drawing.Size(73, 20)
+		Me.Avsluta.Size = New System.Drawing.Size(73, 24)
 		Me.Avsluta.TabIndex = 41
 		Me.Avsluta.Text = "Avsluta"
 		'

@@ -193,6 +193,28 @@ localerror:
 		End Try
 	End Sub
 	
+	''' <summary>
+	''' Mono's print preview gives its Print button no action; this hands the click to the
+	''' document, as the preview does by itself on Windows (where its tool bar is no ToolBar).
+	''' </summary>
+	Private Sub PrintPreviewDialog1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PrintPreviewDialog1.Load
+		For Each verktyg As Control In PrintPreviewDialog1.Controls
+			If TypeOf verktyg Is ToolBar Then
+				RemoveHandler CType(verktyg, ToolBar).ButtonClick, AddressOf Förhandsvisning_ButtonClick
+				AddHandler CType(verktyg, ToolBar).ButtonClick, AddressOf Förhandsvisning_ButtonClick
+			End If
+		Next
+	End Sub
+	
+	Private Sub Förhandsvisning_ButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ToolBarButtonClickEventArgs)
+		' The preview leaves its own controller on the document, which would only draw the pages
+		' again.
+		If eventArgs.Button Is CType(eventSender, ToolBar).Buttons(0) Then
+			PrintPreviewDialog1.Document.PrintController = New System.Drawing.Printing.StandardPrintController()
+			PrintPreviewDialog1.Document.Print()
+		End If
+	End Sub
+	
 	Private Sub Skrivutknp_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Skrivutknp.Click
 		Skrivut1()
 	End Sub

@@ -83,3 +83,22 @@ Public Class FormulärTest
 		Assert.NotSame(f, Info.DefInstance)
 	End Sub
 End Class
+
+''' <summary>
+''' The help file the ? menu opens.
+''' </summary>
+Public Class HjälpTest
+	<Fact>
+	Public Sub Hjälp_VarjeÄmneFinnsIHjälpfilenOchMenynSvarar()
+		Dim chm As String = System.Text.Encoding.ASCII.GetString(System.IO.File.ReadAllBytes(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "KylbehHelp.chm")))
+		For Each ämne As String In New String() {"allment", "snabbinstruktion", "transmission1", "vermegenomgangsmodul", "ventilationsverme", "kylbehovvaror", "varordatabas", "ovrigvarme", "totalkyl"}
+			Assert.Contains("/html/" & ämne & ".htm", chm)
+		Next
+		' Mono starts the help viewer that MONO_HELP_VIEWER names; here one that shows nothing.
+		Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", "true")
+		Dim f As New Kylbehov()
+		For Each punkt As ToolStripMenuItem In New ToolStripMenuItem() {f.mnuContens, f.mnuPart1, f.Mnuinstru, f.mnuPart2, f.MnuVGGT, f.mnuPart3, f.mnuPart4, f.Mnuspec, f.mnuPart5, f.mnuPart6}
+			punkt.PerformClick()
+		Next
+	End Sub
+End Class

@@ -30,6 +30,7 @@ Public Class DatabasTest
 		Dim lax As DataRow() = igen.fysikaliskadata.Select("Vara = 'Lax'")
 		Assert.Equal(8, lax(0)("PostKey"))
 		Assert.Equal(7, igen.fysikaliskadata.Count)
+		f.Dispose()
 	End Sub
 
 	''' <summary>

@@ -484,6 +484,14 @@ Partial Friend Class Databa2
         End If
     End Sub
 
+    Private Sub FysikaliskadataBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles FysikaliskadataBindingSource.ListChanged
+        ' The navigator's Add new shows the new empty record: Mono's AddNew, unlike .NET's, leaves
+        ' Position on the record that was shown.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            Me.FysikaliskadataBindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
     Private Sub BindingNavigatorSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorSave.Click
 
     End Sub

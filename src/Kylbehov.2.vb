@@ -453,13 +453,16 @@ fel:
 			ElseIf KYLBEH1.Väljare = 7 Then 
 			End If
 			
-			' Copies the goods totals back only when the other form has set Uppdatera. The
-			' ripening inputs are cleared to show the totals replaced them.
+			' Copies the goods totals back once after the other form has set Uppdatera, so later
+			' activations keep values typed since. The ripening inputs are cleared to show the
+			' totals replaced them; clearing them selects "3", so the report is set back to "4".
 			If KYLBEH1.Uppdatera Then
+				KYLBEH1.Uppdatera = False
 				Mogningsvärmevaror.Text = KYLBEH1.Mognadsvärmetot
 				Nedkylningvaror.Text = KYLBEH1.kylbehovvaror
 				Viktmogning.Text = ""
 				Mogningsvärme1.Text = ""
+				KYLBEH1.VarorVal = "4"
 			End If
 		End If
 		

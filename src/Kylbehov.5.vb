@@ -185,6 +185,11 @@ localerror:
 		' The SkrivutHuv dialog is shown modally before the preview and outside the Try, so only
 		' the preview is covered by the handler.
 		SkrivutHuv.DefInstance.ShowDialog()
+		' SkrivutHuv ends with Hide, and Mono enables the forms that ShowDialog disabled only when
+		' the dialog closes.
+		For Each öppen As Form In Application.OpenForms
+			öppen.Enabled = True
+		Next
 		Try
 			PrintPreviewDialog1.Document = PrintDocument1
 			PrintPreviewDialog1.ShowDialog()

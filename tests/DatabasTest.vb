@@ -33,6 +33,23 @@ Public Class DatabasTest
 		f.Dispose()
 	End Sub
 
+	<Fact>
+	Public Sub Livsmedel_NyPostVisasINavigatornOchLämnarDenFöregåendeOrörd()
+		NyDatamapp()
+		Dim f As New Databa2()
+		f.Show()
+		f.BindingNavigatorAddNewItem.PerformClick()
+		Assert.Equal("8", f.BindingNavigatorPositionItem.Text)
+		Assert.Equal("", f.VaraTextBox.Text)
+		' Typed, then the field is left.
+		f.VaraTextBox.Text = "Lax"
+		f.VaraTextBox.DataBindings(0).WriteValue()
+		f.SavepostTxt.PerformClick()
+		Assert.Equal(8, f.DBKylbDS.fysikaliskadata.Select("Vara = 'Lax'")(0)("PostKey"))
+		Assert.Equal(1, f.DBKylbDS.fysikaliskadata.Select("Vara = 'Bananer'").Length)
+		f.Dispose()
+	End Sub
+
 	''' <summary>
 	''' Databa1 over the main window at the given room temperature, with one column filled in.
 	''' </summary>
@@ -88,5 +105,43 @@ Public Class DatabasTest
 		Assert.True(KYLBEH1.Uppdatera)
 		Assert.Equal("0,04", KYLBEH1.Mognadsvärmetot)
 		Assert.Equal("1,223", KYLBEH1.kylbehovvaror)
+	End Sub
+
+	''' <summary>
+	''' The main window activated again, as when focus comes back from another form.
+	''' </summary>
+	Private Shared Sub Aktivera(ByVal f As Kylbehov)
+		Artinsoft.VB6.Gui.ActivateHelper.myActiveForm = Nothing
+		Höj(f, "Activated")
+	End Sub
+
+	<Fact>
+	Public Sub Varor_EgnaVärdenBlirKvarEfterDatabasensSummor()
+		Varor("2", "Äpplen", "18", "24", "2000").OK.PerformClick()
+		Dim f As Kylbehov = Kylbehov.DefInstance
+		Aktivera(f)
+		Assert.Equal("1,348", f.Nedkylningvaror.Text)
+		f.OmsättningSpec.Checked = True
+		f.Viktmogning.Text = "1000"
+		f.Mogningsvärme1.Text = "0,5"
+		f.Nedkylningvaror.Text = "1,2"
+		Aktivera(f)
+		Assert.Equal("1000", f.Viktmogning.Text)
+		Assert.Equal("1,7", f.Totaltkylbehovvaror.Text)
+		Assert.Equal("3", KYLBEH1.VarorVal)
+	End Sub
+
+	<Fact>
+	Public Sub Varor_DatabasensVarorEfterEgnaVärdenGerVarutabellen()
+		Dim f As Kylbehov = Kylbehov.DefInstance
+		f.Rumtemp.Text = "-20"
+		f.OmsättningSpec.Checked = True
+		f.Viktmogning.Text = "1000"
+		f.Mogningsvärme1.Text = "0,5"
+		f.Varorspec.Checked = True
+		Varor("-20", "Torsk", "5", "10", "500").OK.PerformClick()
+		Aktivera(f)
+		Assert.Equal("", f.Viktmogning.Text)
+		Assert.Equal("4", KYLBEH1.VarorVal)
 	End Sub
 End Class

@@ -30,4 +30,38 @@ Public Class UtskriftTest
 		Assert.Equal("4", KYLBEH1.VarorVal)
 		Assert.Equal(1, Sidor(f))
 	End Sub
+
+	<Fact>
+	Public Sub Skrivut_HuvudfönstretTarEmotInmatningEfteråt()
+		Dim f As Kylbehov = NyttRum("2")
+		Dim rubriker As New List(Of String)
+		Dim svar As New Timer()
+		svar.Interval = 200
+		AddHandler svar.Tick, Sub()
+			' The start-up messages of the main window's Load are answered first.
+			For Each öppen As Form In Application.OpenForms
+				If öppen.GetType().Name = "MessageBoxForm" Then
+					öppen.Close()
+					Exit Sub
+				End If
+			Next
+			If SkrivutHuv.DefInstance.Visible Then
+				rubriker.Add(SkrivutHuv.DefInstance.Projekt.Text)
+				SkrivutHuv.DefInstance.Projekt.Text = "Provrum 7"
+				SkrivutHuv.DefInstance.Command1.PerformClick()
+			ElseIf f.PrintPreviewDialog1.Visible Then
+				f.PrintPreviewDialog1.Close()
+			End If
+		End Sub
+		svar.Start()
+		f.Show()
+		f.Skrivut.PerformClick()
+		Assert.True(f.Enabled)
+		f.Skrivutknp.PerformClick()
+		svar.Stop()
+		Assert.Equal(2, rubriker.Count)
+		Assert.Equal("Provrum 7", rubriker(1))
+		Assert.True(f.Enabled)
+		f.Close()
+	End Sub
 End Class

@@ -487,7 +487,7 @@ Partial Friend Class Databa2
     Private Sub FysikaliskadataBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles FysikaliskadataBindingSource.ListChanged
         ' The navigator's Add new shows the new empty record: Mono's AddNew, unlike .NET's, leaves
         ' Position on the record that was shown.
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.FysikaliskadataBindingSource(e.NewIndex), DataRowView).IsNew Then
             Me.FysikaliskadataBindingSource.Position = e.NewIndex
         End If
     End Sub

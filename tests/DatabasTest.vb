@@ -38,6 +38,7 @@ Public Class DatabasTest
 		NyDatamapp()
 		Dim f As New Databa2()
 		f.Show()
+		Assert.Equal("Bananer", f.VaraTextBox.Text)
 		f.BindingNavigatorAddNewItem.PerformClick()
 		Assert.Equal("8", f.BindingNavigatorPositionItem.Text)
 		Assert.Equal("", f.VaraTextBox.Text)
@@ -133,6 +134,7 @@ Public Class DatabasTest
 
 	<Fact>
 	Public Sub Varor_DatabasensVarorEfterEgnaVärdenGerVarutabellen()
+		NyDatamapp()
 		Dim f As Kylbehov = Kylbehov.DefInstance
 		f.Rumtemp.Text = "-20"
 		f.OmsättningSpec.Checked = True

@@ -482,6 +482,7 @@ Partial Friend Class Databa2
             KeyAscii = 0
             Me.CpkylTextBox.Focus()
         End If
+        If KeyAscii = 0 Then e.Handled = True
     End Sub
 
     Private Sub FysikaliskadataBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles FysikaliskadataBindingSource.ListChanged

@@ -2692,8 +2692,7 @@ Partial Class Kylbehov
 		'
 		'HelpHtmlLocal
 		'
-		Me.HelpHtmlLocal.HelpNamespace = "C:\Users\User\Documents\VB2011\Kylbehov_UpgradedCode8\Upgraded\bin\KylbehHelp.ch" & _
-			"m"
+		Me.HelpHtmlLocal.HelpNamespace = "KylbehHelp.chm"
 		'
 		'Kylbehov
 		'

@@ -140,8 +140,8 @@ ErrorHandler:
     End Sub
     Private Sub Inkommandeluft_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Inkommandeluft.Leave
         Dim Text As String = ""
-        ' AndAlso skips the conversion when the field is empty.
-        If Inkommandeluft.Text <> "" AndAlso (CDbl(Inkommandeluft.Text) > 40 Or CDbl(Inkommandeluft.Text) < -40) Then
+        ' AndAlso skips the conversion when the field holds no number, such as a lone "-".
+        If IsNumeric(Inkommandeluft.Text) AndAlso (CDbl(Inkommandeluft.Text) > 40 Or CDbl(Inkommandeluft.Text) < -40) Then
             Text = "Kontrollera om angivet värde stämmer "
             System.Windows.Forms.MessageBox.Show(Text, "Orimligt värde?", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
         End If
@@ -181,7 +181,7 @@ ErrorHandler:
         Dim Text As String = ""
         ' A value outside 1 to 24 hours is reset to 16. That assignment fires Komptid_TextChanged,
         ' so Summaber runs again with 16.
-        If Komptid.Text <> "" AndAlso (CDbl(Komptid.Text) > 24 Or CDbl(Komptid.Text) < 1) Then
+        If IsNumeric(Komptid.Text) AndAlso (CDbl(Komptid.Text) > 24 Or CDbl(Komptid.Text) < 1) Then
             Text = "Drifttiden för kompressorn skall vara "
             Text = Text & vbLf & "mellan 1 och 24 timmar."
             System.Windows.Forms.MessageBox.Show(Text, "Drifttid", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
@@ -193,6 +193,7 @@ ErrorHandler:
         Dim Shift As Integer = eventArgs.KeyData \ &H10000
         If KeyCode = 46 Then
             KeyCode = 35
+            eventArgs.Handled = True
         End If
     End Sub
     Private Sub Komptidsum_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Komptidsum.KeyPress
@@ -389,6 +390,7 @@ ErrorHandler:
         Dim Shift As Integer = eventArgs.KeyData \ &H10000
         If (Varorspec.Checked = True) AndAlso (KeyCode = 46) Then
             KeyCode = 35
+            eventArgs.Handled = True
         End If
     End Sub
     Private Sub Mogningsvärmevaror_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Mogningsvärmevaror.KeyPress
@@ -491,6 +493,7 @@ ErrorHandler:
         Dim Shift As Integer = eventArgs.KeyData \ &H10000
         If (Varorspec.Checked = True) AndAlso (KeyCode = 46) Then
             KeyCode = 35
+            eventArgs.Handled = True
         End If
     End Sub
     Private Sub Nedkylningvaror_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Nedkylningvaror.KeyPress
@@ -531,8 +534,9 @@ ErrorHandler:
     Private Sub Nedkylningvaror_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Nedkylningvaror.Leave
         Dim Text As String = ""
         ' A lone "-" or "-," is what is left while a negative room temperature is still being
-        ' typed. CDbl would fail on it, and this handler has no error handler.
-        If Rumtemp.Text = "" Or Volym.Text = "" Or Rumtemp.Text = "-" Or Rumtemp.Text = "-," Then
+        ' typed. CDbl would fail on it, or on any text that is no number, and this handler has no
+        ' error handler.
+        If Not IsNumeric(Rumtemp.Text) Or Volym.Text = "" Then
             Exit Sub
         Else
             ' Above -1 degrees the room counts as a cold room; at -1 and below, as a freezer. Each
@@ -553,7 +557,7 @@ ErrorHandler:
                 ' The warning shows once 0,7 of the entered value exceeds the reference, that is,
                 ' above about 1,43 times it (0,747 in the example). The reference has been
                 ' formatted to at most three decimals, so the rounded value is compared.
-                If Nedkylningvaror.Text <> "" Then If CDbl(Nedkylningvaror.Text) * 0.7 > StringsHelper.ToDoubleSafe(Text) Then System.Windows.Forms.MessageBox.Show("Kontrollera om kylrummet klarar av lasten", "Orimligt värde?", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
+                If IsNumeric(Nedkylningvaror.Text) Then If CDbl(Nedkylningvaror.Text) * 0.7 > StringsHelper.ToDoubleSafe(Text) Then System.Windows.Forms.MessageBox.Show("Kontrollera om kylrummet klarar av lasten", "Orimligt värde?", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
             Else
                 ' For a freezer the goods weight is 5 per unit of volume, cooled from 5 degrees.
                 ' For example, Volym 30 and Rumtemp -20 give 150 and a drop of 25, so the
@@ -567,7 +571,7 @@ ErrorHandler:
                 Text = StringsHelper.Format(CDbl(Inlastvikt) / 24 * CDbl(Cpvara) * CDbl(Nedkyls) / 3600, "#0.0##")
                 ' This is the same 0,7 test as in the cold-room branch, applied to the freezer
                 ' reference.
-                If Nedkylningvaror.Text <> "" Then If CDbl(Nedkylningvaror.Text) * 0.7 > StringsHelper.ToDoubleSafe(Text) Then System.Windows.Forms.MessageBox.Show("Kontrollera om Frysrummet klarar av lasten", "Orimligt värde?", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
+                If IsNumeric(Nedkylningvaror.Text) Then If CDbl(Nedkylningvaror.Text) * 0.7 > StringsHelper.ToDoubleSafe(Text) Then System.Windows.Forms.MessageBox.Show("Kontrollera om Frysrummet klarar av lasten", "Orimligt värde?", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
             End If
         End If
     End Sub
@@ -592,6 +596,7 @@ ErrorHandler:
         Dim Shift As Integer = eventArgs.KeyData \ &H10000
         If KeyCode = 46 Then
             KeyCode = 35
+            eventArgs.Handled = True
         End If
     End Sub
     Private Sub Netto_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Netto.KeyPress

@@ -341,11 +341,10 @@ Partial Friend Class Kylbehov
 			
 omsättningm_error: 
 			' Error 13 is a type mismatch, raised when Volym or Rumtemp holds text that cannot be
-			' read as a number. Resume Next continues with the statement after the failing one, so
-			' the remaining fields are still written from whatever the variables held.
+			' read as a number. The goods fields then keep what they held, as for an empty field.
 			If Err.Number = 13 Then
                 MessageBox.Show("Fel, kontrollera inslagna värden", Application.ProductName)
-				Resume Next
+				Exit Sub
 			End If
 			Felnr = "Oväntat fel #" & Str(Err.Number) & Err.Description
 			MessageBox.Show(Felnr, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -414,7 +413,7 @@ omsättningm_error:
 omsättningn_error: 
 			If Err.Number = 13 Then
                 MessageBox.Show("Fel, kontrollera inslagna värden", Application.ProductName)
-				Resume Next
+				Exit Sub
 			End If
 			Felnr = "Oväntat fel #" & Str(Err.Number) & Err.Description
 			MessageBox.Show(Felnr, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -496,6 +495,7 @@ omsättningspec_error:
 		Dim Shift As Integer = eventArgs.KeyData \ &H10000
         If KeyCode = System.Windows.Forms.Keys.Delete Then
             KeyCode = 35
+            eventArgs.Handled = True
         End If
 	End Sub
 	
@@ -530,6 +530,7 @@ omsättningspec_error:
         Dim Shift As Integer = eventArgs.KeyData \ &H10000
         If KeyCode = System.Windows.Forms.Keys.Delete Then
             KeyCode = 35
+            eventArgs.Handled = True
         End If
     End Sub
 	
@@ -567,6 +568,7 @@ omsättningspec_error:
         Dim Shift As Integer = eventArgs.KeyData \ &H10000
         If KeyCode = System.Windows.Forms.Keys.Delete Then
             KeyCode = 35
+            eventArgs.Handled = True
         End If
     End Sub
 	
@@ -599,6 +601,7 @@ omsättningspec_error:
         Dim Shift As Integer = eventArgs.KeyData \ &H10000
         If KeyCode = System.Windows.Forms.Keys.Delete Then
             KeyCode = 35
+            eventArgs.Handled = True
         End If
     End Sub
 
@@ -628,6 +631,7 @@ omsättningspec_error:
         Dim Shift As Integer = eventArgs.KeyData \ &H10000
         If KeyCode = System.Windows.Forms.Keys.Delete Then
             KeyCode = 35
+            eventArgs.Handled = True
         End If
     End Sub
 
@@ -657,6 +661,7 @@ omsättningspec_error:
         Dim Shift As Integer = eventArgs.KeyData \ &H10000
         If KeyCode = System.Windows.Forms.Keys.Delete Then
             KeyCode = 35
+            eventArgs.Handled = True
         End If
     End Sub
 
@@ -686,6 +691,7 @@ omsättningspec_error:
         Dim Shift As Integer = eventArgs.KeyData \ &H10000
         If KeyCode = System.Windows.Forms.Keys.Delete Then
             KeyCode = 35
+            eventArgs.Handled = True
         End If
     End Sub
 

@@ -91,12 +91,12 @@ Partial Class Kylbehov
 		End If
 		Exit Sub
 		
-' Resume Next continues with the statement after the one that failed, so the remaining assignments
-' still run and the message can appear once for each failing conversion.
+' A temperature that cannot be converted leaves the goods fields as they were. Any other error
+' resumes with the statement after the one that failed.
 localerror: 
 		If Err.Number = 13 Then
 			System.Windows.Forms.MessageBox.Show("Fel, kontrollera inslagna värden", System.Windows.Forms.Application.ProductName)
-			Resume Next
+			Exit Sub
 		Else
 			vLoc = "Oväntat fel #" & Str(Err.Number) & Err.Description
 			System.Windows.Forms.MessageBox.Show(vLoc, System.Windows.Forms.Application.ProductName, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
@@ -229,6 +229,7 @@ localerror:
 		Dim Shift As Integer = eventArgs.KeyData \ &H10000
 		If KeyCode = Keys.Delete Then
 			KeyCode = Keys.End
+			eventArgs.Handled = True
 		End If
 	End Sub
 	
@@ -358,13 +359,14 @@ localerror:
 	End Sub
 	
 	''' <summary>
-	''' This only warns. Values outside 1.9 to 200 are kept and used.
+	''' This only warns. Values outside 1.9 to 200 are kept and used. A field that holds no number
+	''' counts as 0 and is warned about.
 	''' </summary>
 	Private Sub Säkfaktor_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Säkfaktor.Leave
 		Dim vLoc As String
 		vLoc = ""
 		' kontroll av värden
-		If CDbl(Säkfaktor.Text) > 200 Or CDbl(Säkfaktor.Text) < 1.9 Then
+		If StringsHelper.ToDoubleSafe(Säkfaktor.Text) > 200 Or StringsHelper.ToDoubleSafe(Säkfaktor.Text) < 1.9 Then
 			vLoc = "Kontrollera om angivet värde stämmer "
 			MessageBox.Show(vLoc, "Orimligt värde?", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
 		End If
@@ -375,6 +377,7 @@ localerror:
 		Dim Shift As Integer = eventArgs.KeyData \ &H10000
 		If KeyCode = Keys.Delete Then
 			KeyCode = Keys.End
+			eventArgs.Handled = True
 		End If
 	End Sub
 	
@@ -426,6 +429,7 @@ localerror:
 		Dim Shift As Integer = eventArgs.KeyData \ &H10000
 		If KeyCode = Keys.Delete Then
 			KeyCode = Keys.End
+			eventArgs.Handled = True
 		End If
 	End Sub
 	
@@ -451,6 +455,7 @@ localerror:
 		Dim Shift As Integer = eventArgs.KeyData \ &H10000
 		If KeyCode = Keys.Delete Then
 			KeyCode = Keys.End
+			eventArgs.Handled = True
 		End If
 	End Sub
 	
@@ -486,6 +491,7 @@ localerror:
 		Dim Shift As Integer = eventArgs.KeyData \ &H10000
 		If KeyCode = Keys.Delete Then
 			KeyCode = Keys.End
+			eventArgs.Handled = True
 		End If
 	End Sub
 	

@@ -113,6 +113,7 @@ Partial Friend Class Kylbehov
         Dim Shift As Integer = eventArgs.KeyData \ &H10000
         If KeyCode = System.Windows.Forms.Keys.Delete Then
             KeyCode = 35
+            eventArgs.Handled = True
         End If
     End Sub
 
@@ -157,6 +158,7 @@ Partial Friend Class Kylbehov
         Dim Shift As Integer = eventArgs.KeyData \ &H10000
         If KeyCode = System.Windows.Forms.Keys.Delete Then
             KeyCode = 35
+            eventArgs.Handled = True
         End If
     End Sub
 
@@ -290,9 +292,9 @@ Partial Friend Class Kylbehov
     Private Sub VGT1_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles VGT1.Leave
         Dim Meddelande As String
         Meddelande = ""
-        ' Values outside 0.0001 to 5 only raise a warning. The text is kept and leaving the field
-        ' is not blocked.
-        If Val(VGT1.Text) > 5 Or CDbl(VGT1.Text) < 0.0001 Then
+        ' Values outside 0.0001 to 5 only raise a warning, an empty field too (it counts as 0). The
+        ' text is kept and leaving the field is not blocked.
+        If Val(VGT1.Text) > 5 Or StringsHelper.ToDoubleSafe(VGT1.Text) < 0.0001 Then
             Meddelande = "Kontrollera om angivet värde stämmer "
             MessageBox.Show(Meddelande, "Orimligt värde?", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If
@@ -346,7 +348,7 @@ Partial Friend Class Kylbehov
     Private Sub VGT2_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles VGT2.Leave
         Dim Meddelande As String
         Meddelande = ""
-        If Val(VGT2.Text) > 5 Or CDbl(VGT2.Text) < 0.0001 Then
+        If Val(VGT2.Text) > 5 Or StringsHelper.ToDoubleSafe(VGT2.Text) < 0.0001 Then
             Meddelande = "Kontrollera om angivet värde stämmer "
             MessageBox.Show(Meddelande, "Orimligt värde?", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If
@@ -401,7 +403,7 @@ Partial Friend Class Kylbehov
     Private Sub VGT3_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles VGT3.Leave
         Dim Meddelande As String
         Meddelande = ""
-        If Val(VGT3.Text) > 5 Or CDbl(VGT3.Text) < 0.0001 Then
+        If Val(VGT3.Text) > 5 Or StringsHelper.ToDoubleSafe(VGT3.Text) < 0.0001 Then
             Meddelande = "Kontrollera om angivet värde stämmer "
             MessageBox.Show(Meddelande, "Orimligt värde?", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If
@@ -456,7 +458,7 @@ Partial Friend Class Kylbehov
     Private Sub VGT4_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles VGT4.Leave
         Dim Meddelande As String
         Meddelande = ""
-        If Val(VGT4.Text) > 5 Or CDbl(VGT4.Text) < 0.0001 Then
+        If Val(VGT4.Text) > 5 Or StringsHelper.ToDoubleSafe(VGT4.Text) < 0.0001 Then
             Meddelande = "Kontrollera om angivet värde stämmer "
             MessageBox.Show(Meddelande, "Orimligt värde?", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If
@@ -511,7 +513,7 @@ Partial Friend Class Kylbehov
     Private Sub VGT5_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles VGT5.Leave
         Dim Meddelande As String
         Meddelande = ""
-        If Val(VGT5.Text) > 5 Or CDbl(VGT5.Text) < 0.0001 Then
+        If Val(VGT5.Text) > 5 Or StringsHelper.ToDoubleSafe(VGT5.Text) < 0.0001 Then
             Meddelande = "Kontrollera om angivet värde stämmer "
             MessageBox.Show(Meddelande, "Orimligt värde?", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If
@@ -567,7 +569,7 @@ Partial Friend Class Kylbehov
     Private Sub VGT6_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles VGT6.Leave
         Dim Meddelande As String
         Meddelande = ""
-        If Val(VGT6.Text) > 5 Or CDbl(VGT6.Text) < 0.0001 Then
+        If Val(VGT6.Text) > 5 Or StringsHelper.ToDoubleSafe(VGT6.Text) < 0.0001 Then
             Meddelande = "Kontrollera om angivet värde stämmer "
             MessageBox.Show(Meddelande, "Orimligt värde?", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If
@@ -643,7 +645,7 @@ Partial Friend Class Kylbehov
         ' goods load below is skipped.
         Ventvärme()
 
-        If Rumtemp.Text = "" Or Volym.Text = "" Then
+        If Not IsNumeric(Rumtemp.Text) Or Volym.Text = "" Then
             Exit Sub
         End If
         If OmsättningN.Checked Then
@@ -700,6 +702,7 @@ Partial Friend Class Kylbehov
         Dim Shift As Integer = eventArgs.KeyData \ &H10000
         If KeyCode = System.Windows.Forms.Keys.Delete Then
             KeyCode = 35
+            eventArgs.Handled = True
         End If
     End Sub
 

@@ -104,8 +104,8 @@ felet:
             Exit Sub
         End If
         ' Keep the current Belyseffekt when belysfast is "1", and wait until area, lighting and
-        ' hours all have text.
-        If Belystid.Text = "" Or Belysning.Text = "" Or Yta.Text = "" Or belysfast = "1" Then Exit Sub
+        ' hours all hold numbers.
+        If Not IsNumeric(Belystid.Text) Or Not IsNumeric(Belysning.Text) Or Yta.Text = "" Or belysfast = "1" Then Exit Sub
 
         ' Under Option Strict Off the strings convert by the current culture, not by Val. Example:
         ' Yta 20, Belysning 10, Belystid 6 gives 0.001 × 20 × 10 × 6 / 24 = 0.05; dividing by 24
@@ -115,7 +115,7 @@ felet:
     Private Sub Yta_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Yta.KeyDown
         Dim KeyCode As Integer = eventArgs.KeyCode
         Dim Shift As Integer = eventArgs.KeyData \ &H10000
-        If KeyCode = System.Windows.Forms.Keys.Delete Then KeyCode = 35
+        If KeyCode = System.Windows.Forms.Keys.Delete Then KeyCode = 35 : eventArgs.Handled = True
 
     End Sub
     Private Sub Yta_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Yta.KeyPress
@@ -152,7 +152,7 @@ felet:
     Private Sub Övrigvärme_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Övrigvärme.KeyDown
         Dim KeyCode As Integer = eventArgs.KeyCode
         Dim Shift As Integer = eventArgs.KeyData \ &H10000
-        If KeyCode = System.Windows.Forms.Keys.Delete Then KeyCode = 35
+        If KeyCode = System.Windows.Forms.Keys.Delete Then KeyCode = 35 : eventArgs.Handled = True
     End Sub
     Private Sub Övrigvärme_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Övrigvärme.KeyPress
         Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)

@@ -58,8 +58,8 @@ Partial Friend Class Kylbehov
 		If e.PageSettings.Landscape Then
 			Dim ÖversätterLandscape As System.Drawing.Printing.PaperSize = PrintDocument1.DefaultPageSettings.PaperSize
 			
-			maxbredd = ÖversätterLandscape.Height - marginTop - marginBottom
-			maxhojd = ÖversätterLandscape.Width - marginRight - marginLeft
+			maxbredd = ÖversätterLandscape.Height - marginLeft - marginRight
+			maxhojd = ÖversätterLandscape.Width - marginTop - marginBottom
 			hejh = ÖversätterLandscape.Height
 			tomrad = ÖversätterLandscape.Width
 			ÖversätterLandscape = Nothing
@@ -108,7 +108,8 @@ Partial Friend Class Kylbehov
 		Dim printTextTitle As String
 		printTextTitle = My.Application.Info.Title
 		'Rita rubrik
-		tomrad3 = CInt(e.PageSettings.PaperSize.Width / 2)
+		' The page's centre, across its width in either orientation.
+		tomrad3 = CInt((marginLeft + maxbredd + marginRight) / 2)
 		mysizeF = e.Graphics.MeasureString(printTextTitle, myFont)
 		tomrad4 = mysizeF.Width / 2
 		'Print the next line of text.

@@ -671,7 +671,7 @@ Partial Class värmegenomgångstal
 		'
 		'HelpHtmlLocalVGT
 		'
-		Me.HelpHtmlLocalVGT.HelpNamespace = "C:\Users\Användare1\Documents\VB2011\Kylbehov_UpgradedCode8\Upgraded\bin\KylbehHelp.chm"
+		Me.HelpHtmlLocalVGT.HelpNamespace = "KylbehHelp.chm"
 		'
 		'värmegenomgångstal
 		'

@@ -777,6 +777,7 @@ behandlaFel:
 		
 		If KeyCode = System.Windows.Forms.Keys.Delete Then
 			KeyCode = 35
+			eventArgs.Handled = True
 			Exit Sub
 		End If
 		
@@ -819,6 +820,7 @@ behandlaFel:
 		
 		If KeyCode = System.Windows.Forms.Keys.Delete Then
 			KeyCode = 35
+			eventArgs.Handled = True
 			Exit Sub
 		End If
 		
@@ -857,6 +859,7 @@ behandlaFel:
 		
 		If KeyCode = System.Windows.Forms.Keys.Delete Then
 			KeyCode = 35
+			eventArgs.Handled = True
 			Exit Sub
 		End If
 		
@@ -895,6 +898,7 @@ behandlaFel:
 		
 		If KeyCode = System.Windows.Forms.Keys.Delete Then
 			KeyCode = 35
+			eventArgs.Handled = True
 			Exit Sub
 		End If
 		
@@ -1366,6 +1370,7 @@ behandlaFel:
 		
 		If KeyCode = System.Windows.Forms.Keys.Delete Then
 			KeyCode = 35
+			eventArgs.Handled = True
 			Exit Sub
 		End If
 		

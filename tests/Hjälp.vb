@@ -32,6 +32,31 @@ Module Hjälp
 	End Sub
 
 	''' <summary>
+	''' Runs the steps and answers each message box they show; gives the boxes' captions.
+	''' </summary>
+	Function Meddelanden(ByVal steg As Action) As List(Of String)
+		Dim rubriker As New List(Of String)
+		Dim svar As New Timer()
+		svar.Interval = 100
+		AddHandler svar.Tick, Sub()
+			For Each öppen As Form In Application.OpenForms
+				If öppen.GetType().Name = "MessageBoxForm" Then
+					rubriker.Add(öppen.Text)
+					öppen.Close()
+					Exit Sub
+				End If
+			Next
+		End Sub
+		svar.Start()
+		Try
+			steg()
+		Finally
+			svar.Stop()
+		End Try
+		Return rubriker
+	End Function
+
+	''' <summary>
 	''' A fresh data folder, set as Kylbehov_Load sets it.
 	''' </summary>
 	Function NyDatamapp() As String

@@ -21,6 +21,9 @@ Public Class HuvudfönsterTest
 		Assert.Equal("0,153", f.QGolv.Text)
 		Assert.Equal("0,153", f.QTak.Text)
 		Assert.Equal("0,718", f.QTransmission.Text)
+		' An emptied U-value is warned about when the field is left.
+		f.VGT1.Text = ""
+		Assert.Equal(New String() {"Orimligt värde?"}, Meddelanden(Sub() Höj(f.VGT1, "Leave")))
 	End Sub
 
 	<Fact>
@@ -31,6 +34,9 @@ Public Class HuvudfönsterTest
 			Assert.Equal("0,114", f.QVägg1.Text)
 			Assert.Equal("0,153", f.QGolv.Text)
 		Next
+		f.Rumtemp.Text = "-"
+		Assert.Empty(Meddelanden(Sub() f.Längd.Text = "6"))
+		Assert.Equal("72", f.Volym.Text)
 	End Sub
 
 	<Fact>
@@ -66,6 +72,9 @@ Public Class HuvudfönsterTest
 		Assert.Equal("0,289", f.Ventilationsvärme.Text)
 		f.DörrOfta.Checked = True
 		Assert.Equal("0,434", f.Ventilationsvärme.Text)
+		' A lone minus sign is no number: leaving the field does not check it.
+		Meddelanden(Sub() f.Inkommandeluft.Text = "-")
+		Höj(f.Inkommandeluft, "Leave")
 	End Sub
 
 	<Fact>
@@ -79,6 +88,13 @@ Public Class HuvudfönsterTest
 		f.Rumtemp.Text = "-20"
 		' 60 × 2 kg / 24 × 3 × (5 + 20) / 3600
 		Assert.Equal("0,104", f.Totaltkylbehovvaror.Text)
+		' A temperature that is no number gives one message, and the goods load stays.
+		Meddelanden(Sub() f.Rumtemp.Text = ",")
+		Assert.Equal(1, Meddelanden(Sub() f.OmsättningM.Checked = True).Count)
+		Assert.Equal("0,104", f.Totaltkylbehovvaror.Text)
+		f.Rumtemp.Text = "-,"
+		Assert.Equal(1, Meddelanden(Sub() f.OmsättningN.Checked = True).Count)
+		Assert.Equal("0,104", f.Totaltkylbehovvaror.Text)
 	End Sub
 
 	<Fact>
@@ -91,6 +107,11 @@ Public Class HuvudfönsterTest
 		Assert.Equal("100,0", f.Mogningsvärmevaror.Text)
 		Assert.Equal("101,2", f.Totaltkylbehovvaror.Text)
 		Assert.Equal("3", KYLBEH1.VarorVal)
+		' Fields that hold no number are not checked when the field is left.
+		Meddelanden(Sub() f.Nedkylningvaror.Text = ",")
+		Höj(f.Nedkylningvaror, "Leave")
+		Meddelanden(Sub() f.Rumtemp.Text = ",")
+		Höj(f.Nedkylningvaror, "Leave")
 	End Sub
 
 	<Fact>
@@ -102,6 +123,10 @@ Public Class HuvudfönsterTest
 		Assert.Equal("0,3", f.Övrigvärme.Text)
 		f.Människor.Text = ""
 		Assert.Equal("0,1", f.Övrigvärme.Text)
+		' The area changes while the lighting field holds no number: the lighting load stays.
+		Meddelanden(Sub() f.Belysning.Text = ",")
+		Assert.Empty(Meddelanden(Sub() f.Längd.Text = "6"))
+		Assert.Equal("0,1", f.Belyseffekt.Text)
 	End Sub
 
 	<Fact>
@@ -116,6 +141,11 @@ Public Class HuvudfönsterTest
 		' Running time 0 would divide by zero: the totals stay.
 		f.Komptid.Text = "0"
 		Assert.Equal("2,69", f.Totalt.Text)
+		' Leaving a field that holds no number: the safety factor warns, the running time waits.
+		Meddelanden(Sub() f.Komptid.Text = ",")
+		Höj(f.Komptid, "Leave")
+		Meddelanden(Sub() f.Säkfaktor.Text = ",")
+		Assert.Equal(New String() {"Orimligt värde?"}, Meddelanden(Sub() Höj(f.Säkfaktor, "Leave")))
 	End Sub
 
 	<Fact>

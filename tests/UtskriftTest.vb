@@ -31,6 +31,40 @@ Public Class UtskriftTest
 		Assert.Equal(1, Sidor(f))
 	End Sub
 
+	''' <summary>
+	''' Draws the page on a sheet of the paper's size, turned as the page settings say.
+	''' </summary>
+	Private Class Ark
+		Inherits PrintController
+		Public Bild As System.Drawing.Bitmap
+
+		Public Overrides Function OnStartPage(ByVal document As PrintDocument, ByVal e As PrintPageEventArgs) As System.Drawing.Graphics
+			Dim papper As PaperSize = e.PageSettings.PaperSize
+			If e.PageSettings.Landscape Then
+				Bild = New System.Drawing.Bitmap(papper.Height, papper.Width)
+			Else
+				Bild = New System.Drawing.Bitmap(papper.Width, papper.Height)
+			End If
+			Return System.Drawing.Graphics.FromImage(Bild)
+		End Function
+	End Class
+
+	<Fact>
+	Public Sub Rapport_LiggandeHållerHögerMarginalen()
+		Dim f As Kylbehov = NyttRum("2")
+		KYLBEH1.VarorVal = "1"
+		f.PrintDocument1.DefaultPageSettings.Landscape = True
+		Dim ark As New Ark()
+		f.PrintDocument1.PrintController = ark
+		f.PrintDocument1.Print()
+		' The amounts are right-aligned on the margin of 75 (A4 across: 1169 wide).
+		For x As Integer = ark.Bild.Width - 74 To ark.Bild.Width - 1
+			For y As Integer = 0 To ark.Bild.Height - 1
+				Assert.Equal(0, CInt(ark.Bild.GetPixel(x, y).A))
+			Next
+		Next
+	End Sub
+
 	<Fact>
 	Public Sub Skrivut_HuvudfönstretTarEmotInmatningEfteråt()
 		Dim f As Kylbehov = NyttRum("2")

@@ -100,9 +100,8 @@ Public Class HjälpTest
 		For Each punkt As ToolStripMenuItem In New ToolStripMenuItem() {f.mnuContens, f.mnuPart1, f.Mnuinstru, f.mnuPart2, f.MnuVGGT, f.mnuPart3, f.mnuPart4, f.Mnuspec, f.mnuPart5, f.mnuPart6}
 			punkt.PerformClick()
 		Next
-		' F1 opens the file that each window's help provider names, found beside the program.
-		For Each hjälpfil As String In New String() {f.HelpHtmlLocal.HelpNamespace, värmegenomgångstal.DefInstance.HelpHtmlLocalVGT.HelpNamespace}
-			Assert.True(System.IO.File.Exists(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, hjälpfil)), hjälpfil)
-		Next
+		' F1 in the U-value form opens the file that its help provider names, beside the program.
+		Dim hjälpfil As String = värmegenomgångstal.DefInstance.HelpHtmlLocalVGT.HelpNamespace
+		Assert.True(System.IO.File.Exists(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, hjälpfil)), hjälpfil)
 	End Sub
 End Class

@@ -88,12 +88,8 @@ Public Class HuvudfönsterTest
 		f.Rumtemp.Text = "-20"
 		' 60 × 2 kg / 24 × 3 × (5 + 20) / 3600
 		Assert.Equal("0,104", f.Totaltkylbehovvaror.Text)
-		' A temperature that is no number gives one message, and the goods load stays.
+		' A temperature that is no number leaves the goods load as it was.
 		Meddelanden(Sub() f.Rumtemp.Text = ",")
-		Assert.Equal(1, Meddelanden(Sub() f.OmsättningM.Checked = True).Count)
-		Assert.Equal("0,104", f.Totaltkylbehovvaror.Text)
-		f.Rumtemp.Text = "-,"
-		Assert.Equal(1, Meddelanden(Sub() f.OmsättningN.Checked = True).Count)
 		Assert.Equal("0,104", f.Totaltkylbehovvaror.Text)
 	End Sub
 

@@ -32,19 +32,14 @@ Public Class UtskriftTest
 	End Sub
 
 	''' <summary>
-	''' Draws the page on a sheet of the paper's size, turned as the page settings say.
+	''' Draws the page on a sheet of the paper turned across (landscape).
 	''' </summary>
 	Private Class Ark
 		Inherits PrintController
 		Public Bild As System.Drawing.Bitmap
 
 		Public Overrides Function OnStartPage(ByVal document As PrintDocument, ByVal e As PrintPageEventArgs) As System.Drawing.Graphics
-			Dim papper As PaperSize = e.PageSettings.PaperSize
-			If e.PageSettings.Landscape Then
-				Bild = New System.Drawing.Bitmap(papper.Height, papper.Width)
-			Else
-				Bild = New System.Drawing.Bitmap(papper.Width, papper.Height)
-			End If
+			Bild = New System.Drawing.Bitmap(e.PageSettings.PaperSize.Height, e.PageSettings.PaperSize.Width)
 			Return System.Drawing.Graphics.FromImage(Bild)
 		End Function
 	End Class

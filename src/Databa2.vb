@@ -5,7 +5,6 @@ Imports Artinsoft.VB6.Gui
 Partial Friend Class Databa2
     Inherits System.Windows.Forms.Form
 
-    Dim Data2 As Object
     Private isInitializingComponent As Boolean
 
 #Region "Upgrade Support "

@@ -25,12 +25,9 @@ Partial Friend Class Kylbehov
 		Dim maxbredd As Integer
 		Dim maxhojd As Integer
 		Dim marginLeft, marginTop, marginRight As Integer
-		Dim x1qq, x2qq, x3qq, x4qq, x5qq, x6qq, x7qq, x8qq As Integer
-		Dim y1qq, y2qq, y3qq, y4qq, y5qq, y6qq, y7qq, y8qq, y9qq As Integer
-		Dim z1qq, z2qq, z3qq, z4qq, z5qq, z6qq As Integer
+		Dim x1qq, x2qq, x3qq, x4qq, x5qq, x6qq, x7qq As Integer
 		Dim mysizeF As System.Drawing.SizeF
 		Dim myFont As System.Drawing.Font
-		Dim hejh As Integer
 		Dim extra As Integer
 		Dim printText As String
 		
@@ -60,8 +57,6 @@ Partial Friend Class Kylbehov
 			
 			maxbredd = ÖversätterLandscape.Height - marginLeft - marginRight
 			maxhojd = ÖversätterLandscape.Width - marginTop - marginBottom
-			hejh = ÖversätterLandscape.Height
-			tomrad = ÖversätterLandscape.Width
 			ÖversätterLandscape = Nothing
 		End If
 		
@@ -70,8 +65,8 @@ Partial Friend Class Kylbehov
 		' starts at x = 652.
 		tomrad2 = marginLeft + maxbredd
 		
-		' These are the column positions for the tables. The fixed offsets add up to 650 past the
-		' left margin, so narrow paper can clip the last column.
+		' These are the column positions for the tables. The last starts 550 past the left margin,
+		' so narrow paper can clip it.
 		x1qq = marginLeft
 		x2qq = marginLeft + 20
 		x3qq = marginLeft + 145
@@ -79,27 +74,6 @@ Partial Friend Class Kylbehov
 		x5qq = marginLeft + 310
 		x6qq = marginLeft + 425
 		x7qq = marginLeft + 550
-		x8qq = marginLeft + 650
-		
-		
-		y1qq = marginLeft + 0
-		y2qq = marginLeft + 20
-		y3qq = marginLeft + 125
-		y4qq = marginLeft + 155
-		y5qq = marginLeft + 220
-		y6qq = marginLeft + 350
-		y7qq = marginLeft + 425
-		y8qq = marginLeft + 435
-		y9qq = marginLeft + 525
-		
-		z1qq = marginLeft + 660
-		z2qq = marginLeft + 710
-		z3qq = marginLeft + 760
-		z4qq = marginLeft + 770
-		z5qq = marginLeft + 845
-		z6qq = marginLeft + 955
-		
-		
 		
 		' mätdat holds the print date here and is reused below as a buffer for each computed table
 		' cell.

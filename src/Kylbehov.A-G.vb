@@ -71,7 +71,7 @@ Partial Friend Class Kylbehov
 		If Avfrostval.Checked = True Then
 			' Defrost heat is 5 % of ventilation + goods + transmission, e.g. 2 + 3 + 5 = 10 gives
 			' "0,5". The format keeps one to three decimals.
-			Avfrostv.Text = StringsHelper.Format(CDbl(0.05 * (CDbl(Ventilationsvärme.Text) + CDbl(Totaltkylbehovvaror.Text) + CDbl(QTransmission.Text))), "#0.0##")
+			Avfrostv.Text = StringsHelper.Format(0.05 * (CDbl(Ventilationsvärme.Text) + CDbl(Totaltkylbehovvaror.Text) + CDbl(QTransmission.Text)), "#0.0##")
 		End If
 		
 		Exit Sub
@@ -146,7 +146,7 @@ fel:
 		If Belystid.Text = "" Or Belysning.Text = "" Or Belysning.Text = "." Or Yta.Text = "" Or KYLBEH1.belysfast = "1" Then Exit Sub
 		' Area × lighting value × running hours / 24, scaled by 0.001, e.g. 20 × 10 × 12 / 24 ×
 		' 0.001 = 0,1.
-		Belyseffekt.Text = StringsHelper.Format(CDbl(0.001 * CDbl(Yta.Text) * CDbl(Belysning.Text) * CDbl(Belystid.Text) / 24), "#0.0##")
+		Belyseffekt.Text = StringsHelper.Format(0.001 * CDbl(Yta.Text) * CDbl(Belysning.Text) * CDbl(Belystid.Text) / 24, "#0.0##")
 		Exit Sub
 fel: 
 		If Err.Number = 13 Then
@@ -198,7 +198,7 @@ fel:
 		On Error GoTo fel
 		KYLBEH1.belysfast = "0"
 		If Belystid.Text = "" Or Belysning.Text = "" Or Yta.Text = "" Then Exit Sub
-		Belyseffekt.Text = StringsHelper.Format(CDbl(0.001 * CDbl(Yta.Text) * CDbl(Belysning.Text) * CDbl(Belystid.Text) / 24), "#0.0##")
+		Belyseffekt.Text = StringsHelper.Format(0.001 * CDbl(Yta.Text) * CDbl(Belysning.Text) * CDbl(Belystid.Text) / 24, "#0.0##")
 		Exit Sub
 fel: 
 		If Err.Number = 13 Then
@@ -238,7 +238,7 @@ fel:
 		' Running time is warned about outside 0-24 hours but not changed.
 		If IsNumeric(Belystid.Text) AndAlso (CDbl(Belystid.Text) > 24 Or CDbl(Belystid.Text) < 0) Then
 			x = "Drifttiden för Belysningen skall vara "
-			x = x & (Chr(10)).ToString & "mellan 0 och 24 timmar."
+			x = x & vbLf & "mellan 0 och 24 timmar."
 			System.Windows.Forms.MessageBox.Show(x, "Drifttid för belysning", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
 		End If
 	End Sub
@@ -365,7 +365,7 @@ fel:
 		If Ventilationsvärme.Text = "" Or Totaltkylbehovvaror.Text = "" Or QTransmission.Text = "" Or KYLBEH1.Fläktfast = "1" Then Exit Sub
 		If Fläktval.Checked = True Then
 			' Fan heat is 8 % of the same three loads, e.g. 10 gives "0,8".
-			Fläktmotorer.Text = StringsHelper.Format(CDbl(0.08 * (CDbl(Ventilationsvärme.Text) + CDbl(Totaltkylbehovvaror.Text) + CDbl(QTransmission.Text))), "#0.0##")
+			Fläktmotorer.Text = StringsHelper.Format(0.08 * (CDbl(Ventilationsvärme.Text) + CDbl(Totaltkylbehovvaror.Text) + CDbl(QTransmission.Text)), "#0.0##")
 		End If
 		
 		Exit Sub
@@ -481,17 +481,17 @@ fel:
 		
 		Dim mess As String
 		mess = "Detta program är utvecklat av Talveto Beltelin och beräknar kylbehovet för ett givet kyl eller frysrum."
-		mess = mess & (Chr(10)).ToString
+		mess = mess & vbLf
 		mess = mess & "För att göra datorprogrammet enkelt att använda har vissa förenklingar"
 		mess = mess & " gjords i beräkningar och antal indataparametrar."
-		mess = mess & (Chr(10)).ToString
+		mess = mess & vbLf
 		mess = mess & "Detta medför att användaren måste kontrollera resultatet och att"
-		mess = mess & (Chr(10)).ToString
+		mess = mess & vbLf
 		mess = mess & "ANVÄNDAREN ENSAMT ANSVARAR FÖR RIKTIGHETEN I RESULTATET."
-		mess = mess & (Chr(10)).ToString
+		mess = mess & vbLf
 		mess = mess & "Information om hur programmet fungerar finns i"
 		mess = mess & " hjälpavsnitten som nås genom att klicka på menyn(?) eller genom att trycka på F1"
-		mess = mess & (Chr(10)).ToString
+		mess = mess & vbLf
 		mess = mess & "Hoppas att programmet underlättar era kylbehovsberäkningar "
 		mess = mess & "och om ni har frågor om detta program kan ni maila dataprogram@caltavex.se"
 		System.Windows.Forms.MessageBox.Show(mess, "Viktig information", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
@@ -546,7 +546,7 @@ fel:
 		End If
 		' (ground temperature − room temperature) × U-value × floor area × 0.001. For example (10
 		' − (−20)) × 0,3 × 5 × 4 × 0.001 gives "0,18". A warmer room gives a negative result.
-		QGolv.Text = StringsHelper.Format(CDbl(0.001 * (CDbl(OmgGolv.Text) - CDbl(Rumtemp.Text)) * CDbl(VGT5.Text) * CDbl(Längd.Text) * CDbl(Bredd.Text)), "#0.###")
+		QGolv.Text = StringsHelper.Format(0.001 * (CDbl(OmgGolv.Text) - CDbl(Rumtemp.Text)) * CDbl(VGT5.Text) * CDbl(Längd.Text) * CDbl(Bredd.Text), "#0.###")
 		Exit Sub
 		
 fel: 

@@ -54,7 +54,7 @@ ErrorHandler:
         End If
         ' Any other error is also shown and then skipped with Resume Next, so the handler never
         ' stops part-way.
-        strMessage = "Oväntat fel #" & Str(System.Convert.ToInt32(Err.Number)) & Err.Description
+        strMessage = "Oväntat fel #" & Str(Err.Number) & Err.Description
         System.Windows.Forms.MessageBox.Show(strMessage, System.Windows.Forms.Application.ProductName, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         Resume Next
     End Sub
@@ -95,12 +95,12 @@ ErrorHandler:
         eventArgs.KeyChar = ChrW(KeyAscii)
     End Sub
     Private Sub Höjd_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Höjd.Leave
-        Dim Text As String = ""
+        Dim Meddelande As String = ""
         ' Val reads only up to the first character that is not part of a number, so "2,5" is
         ' checked as 2. An empty field reads as 0 and also triggers the warning.
         If Val(Höjd.Text) > 20 Or Val(Höjd.Text) < 1 Then
-            Text = "Kontrollera om höjden är rimlig"
-            System.Windows.Forms.MessageBox.Show(Text, "Orimligt värde?", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
+            Meddelande = "Kontrollera om höjden är rimlig"
+            System.Windows.Forms.MessageBox.Show(Meddelande, "Orimligt värde?", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
         End If
     End Sub
     Public Sub Information_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Information.Click
@@ -139,11 +139,11 @@ ErrorHandler:
         eventArgs.KeyChar = ChrW(KeyAscii)
     End Sub
     Private Sub Inkommandeluft_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Inkommandeluft.Leave
-        Dim Text As String = ""
+        Dim Meddelande As String = ""
         ' AndAlso skips the conversion when the field holds no number, such as a lone "-".
         If IsNumeric(Inkommandeluft.Text) AndAlso (CDbl(Inkommandeluft.Text) > 40 Or CDbl(Inkommandeluft.Text) < -40) Then
-            Text = "Kontrollera om angivet värde stämmer "
-            System.Windows.Forms.MessageBox.Show(Text, "Orimligt värde?", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
+            Meddelande = "Kontrollera om angivet värde stämmer "
+            System.Windows.Forms.MessageBox.Show(Meddelande, "Orimligt värde?", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
         End If
     End Sub
     Private Sub Komptid_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Komptid.TextChanged
@@ -178,13 +178,13 @@ ErrorHandler:
         eventArgs.KeyChar = ChrW(KeyAscii)
     End Sub
     Private Sub Komptid_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Komptid.Leave
-        Dim Text As String = ""
+        Dim Meddelande As String = ""
         ' A value outside 1 to 24 hours is reset to 16. That assignment fires Komptid_TextChanged,
         ' so Summaber runs again with 16.
         If IsNumeric(Komptid.Text) AndAlso (CDbl(Komptid.Text) > 24 Or CDbl(Komptid.Text) < 1) Then
-            Text = "Drifttiden för kompressorn skall vara "
-            Text = Text & vbLf & "mellan 1 och 24 timmar."
-            System.Windows.Forms.MessageBox.Show(Text, "Drifttid", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
+            Meddelande = "Drifttiden för kompressorn skall vara "
+            Meddelande = Meddelande & vbLf & "mellan 1 och 24 timmar."
+            System.Windows.Forms.MessageBox.Show(Meddelande, "Drifttid", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
             Komptid.Text = CStr(16)
         End If
     End Sub
@@ -198,15 +198,15 @@ ErrorHandler:
     End Sub
     Private Sub Komptidsum_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Komptidsum.KeyPress
         Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
-        Dim Text As String = ""
+        Dim Meddelande As String = ""
         ' This is a computed field, so every key is swallowed: Enter silently, any other key with
         ' a message.
         If KeyAscii = 13 Then
             KeyAscii = 0
         Else
             KeyAscii = 0
-            Text = "Detta fält har fått sitt värde beräknat och får ej ändras."
-            System.Windows.Forms.MessageBox.Show(Text, "Beräknade fält", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
+            Meddelande = "Detta fält har fått sitt värde beräknat och får ej ändras."
+            System.Windows.Forms.MessageBox.Show(Meddelande, "Beräknade fält", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
         End If
         If KeyAscii = 0 Then
             eventArgs.Handled = True
@@ -237,7 +237,7 @@ ErrorHandler:
             System.Windows.Forms.MessageBox.Show("Fel, kontrollera inslagna värden", System.Windows.Forms.Application.ProductName)
             Resume Next
         End If
-        strMessage = "Oväntat fel #" & Str(System.Convert.ToInt32(Err.Number)) & Err.Description
+        strMessage = "Oväntat fel #" & Str(Err.Number) & Err.Description
         System.Windows.Forms.MessageBox.Show(strMessage, System.Windows.Forms.Application.ProductName, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         Resume Next
     End Sub
@@ -267,12 +267,12 @@ ErrorHandler:
         eventArgs.KeyChar = ChrW(KeyAscii)
     End Sub
     Private Sub Längd_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Längd.Leave
-        Dim Text As String = ""
+        Dim Meddelande As String = ""
         ' Val applies here too. An empty field reads as 0, which lies inside the accepted range,
         ' so no warning is shown.
         If Val(Längd.Text) > 100 Or Val(Längd.Text) < 0 Then
-            Text = "Kontrollera om längden är rimlig"
-            System.Windows.Forms.MessageBox.Show(Text, "Orimligt värde?", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
+            Meddelande = "Kontrollera om längden är rimlig"
+            System.Windows.Forms.MessageBox.Show(Meddelande, "Orimligt värde?", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
         End If
     End Sub
     Public Sub mnuContens_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuContens.Click
@@ -329,7 +329,7 @@ ErrorHandler:
             System.Windows.Forms.MessageBox.Show("Fel, kontrollera inslagna värden", System.Windows.Forms.Application.ProductName)
             Resume Next
         End If
-        strMessage = "Oväntat fel #" & Str(System.Convert.ToInt32(Err.Number)) & Err.Description
+        strMessage = "Oväntat fel #" & Str(Err.Number) & Err.Description
         System.Windows.Forms.MessageBox.Show(strMessage, System.Windows.Forms.Application.ProductName, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         Resume Next
     End Sub
@@ -377,7 +377,7 @@ ErrorHandler:
             System.Windows.Forms.MessageBox.Show("Fel, kontrollera inslagna värden", System.Windows.Forms.Application.ProductName)
             Resume Next
         End If
-        strMessage = "Oväntat fel #" & Str(System.Convert.ToInt32(Err.Number)) & Err.Description
+        strMessage = "Oväntat fel #" & Str(Err.Number) & Err.Description
         System.Windows.Forms.MessageBox.Show(strMessage, System.Windows.Forms.Application.ProductName, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         Resume Next
     End Sub
@@ -395,7 +395,7 @@ ErrorHandler:
     End Sub
     Private Sub Mogningsvärmevaror_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Mogningsvärmevaror.KeyPress
         Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
-        Dim Text As String = ""
+        Dim Meddelande As String = ""
         ' With Varorspec checked, the field holds a computed value and only Enter is accepted,
         ' moving to Belysning. Otherwise it takes numbers like any entry field, and Enter moves to
         ' Nedkylningvaror.
@@ -404,8 +404,8 @@ ErrorHandler:
                 KeyAscii = 0
                 Belysning.Focus()
             Else
-                Text = "Detta fält har fått sitt värde beräknat och får ej ändras."
-                System.Windows.Forms.MessageBox.Show(Text, "Beräknade fält", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
+                Meddelande = "Detta fält har fått sitt värde beräknat och får ej ändras."
+                System.Windows.Forms.MessageBox.Show(Meddelande, "Beräknade fält", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
                 KeyAscii = 0
             End If
         Else
@@ -480,7 +480,7 @@ ErrorHandler:
             System.Windows.Forms.MessageBox.Show("Fel, kontrollera inslagna värden", System.Windows.Forms.Application.ProductName)
             Resume Next
         End If
-        strMessage = "Oväntat fel #" & Str(System.Convert.ToInt32(Err.Number)) & Err.Description
+        strMessage = "Oväntat fel #" & Str(Err.Number) & Err.Description
         System.Windows.Forms.MessageBox.Show(strMessage, System.Windows.Forms.Application.ProductName, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         Resume Next
     End Sub
@@ -498,7 +498,7 @@ ErrorHandler:
     End Sub
     Private Sub Nedkylningvaror_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Nedkylningvaror.KeyPress
         Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
-        Dim Text As String = ""
+        Dim Meddelande As String = ""
         ' The field is locked the same way as Mogningsvärmevaror, but here Enter moves to
         ' Belysning in both modes.
         If (Varorspec.Checked = True) Then
@@ -506,8 +506,8 @@ ErrorHandler:
                 KeyAscii = 0
                 Belysning.Focus()
             Else
-                Text = "Detta fält har fått sitt värde beräknat och får ej ändras."
-                System.Windows.Forms.MessageBox.Show(Text, "Beräknade fält", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
+                Meddelande = "Detta fält har fått sitt värde beräknat och får ej ändras."
+                System.Windows.Forms.MessageBox.Show(Meddelande, "Beräknade fält", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
                 KeyAscii = 0
             End If
         Else
@@ -532,7 +532,7 @@ ErrorHandler:
         eventArgs.KeyChar = ChrW(KeyAscii)
     End Sub
     Private Sub Nedkylningvaror_Leave(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Nedkylningvaror.Leave
-        Dim Text As String = ""
+        Dim Referens As String = ""
         ' A lone "-" or "-," is what is left while a negative room temperature is still being
         ' typed. CDbl would fail on it, or on any text that is no number, and this handler has no
         ' error handler.
@@ -553,11 +553,11 @@ ErrorHandler:
                 spec.Text = Cpvara
                 ' The reference load is weight / 24 * specific heat * drop / 3600. For the example
                 ' above: 900 / 24 * 3,14 * 16 / 3600 ≈ 0,523.
-                Text = StringsHelper.Format(CDbl(Inlastvikt) / 24 * CDbl(Cpvara) * CDbl(Nedkyls) / 3600, "#0.0##")
+                Referens = StringsHelper.Format(CDbl(Inlastvikt) / 24 * CDbl(Cpvara) * CDbl(Nedkyls) / 3600, "#0.0##")
                 ' The warning shows once 0,7 of the entered value exceeds the reference, that is,
                 ' above about 1,43 times it (0,747 in the example). The reference has been
                 ' formatted to at most three decimals, so the rounded value is compared.
-                If IsNumeric(Nedkylningvaror.Text) Then If CDbl(Nedkylningvaror.Text) * 0.7 > StringsHelper.ToDoubleSafe(Text) Then System.Windows.Forms.MessageBox.Show("Kontrollera om kylrummet klarar av lasten", "Orimligt värde?", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
+                If IsNumeric(Nedkylningvaror.Text) Then If CDbl(Nedkylningvaror.Text) * 0.7 > StringsHelper.ToDoubleSafe(Referens) Then System.Windows.Forms.MessageBox.Show("Kontrollera om kylrummet klarar av lasten", "Orimligt värde?", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
             Else
                 ' For a freezer the goods weight is 5 per unit of volume, cooled from 5 degrees.
                 ' For example, Volym 30 and Rumtemp -20 give 150 and a drop of 25, so the
@@ -568,10 +568,10 @@ ErrorHandler:
                 tempsänk.Text = Nedkyls
                 Varuin.Text = Inlastvikt
                 spec.Text = Cpvara
-                Text = StringsHelper.Format(CDbl(Inlastvikt) / 24 * CDbl(Cpvara) * CDbl(Nedkyls) / 3600, "#0.0##")
+                Referens = StringsHelper.Format(CDbl(Inlastvikt) / 24 * CDbl(Cpvara) * CDbl(Nedkyls) / 3600, "#0.0##")
                 ' This is the same 0,7 test as in the cold-room branch, applied to the freezer
                 ' reference.
-                If IsNumeric(Nedkylningvaror.Text) Then If CDbl(Nedkylningvaror.Text) * 0.7 > StringsHelper.ToDoubleSafe(Text) Then System.Windows.Forms.MessageBox.Show("Kontrollera om Frysrummet klarar av lasten", "Orimligt värde?", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
+                If IsNumeric(Nedkylningvaror.Text) Then If CDbl(Nedkylningvaror.Text) * 0.7 > StringsHelper.ToDoubleSafe(Referens) Then System.Windows.Forms.MessageBox.Show("Kontrollera om Frysrummet klarar av lasten", "Orimligt värde?", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
             End If
         End If
     End Sub
@@ -601,15 +601,15 @@ ErrorHandler:
     End Sub
     Private Sub Netto_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Netto.KeyPress
         Dim KeyAscii As Integer = Asc(eventArgs.KeyChar)
-        Dim Text As String = ""
+        Dim Meddelande As String = ""
         ' This is a computed field, so every key is swallowed: Enter silently, any other key with
         ' a message.
         If KeyAscii = 13 Then
             KeyAscii = 0
         Else
             KeyAscii = 0
-            Text = "Detta fält har fått sitt värde beräknat och får ej ändras."
-            System.Windows.Forms.MessageBox.Show(Text, "Beräknade fält", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
+            Meddelande = "Detta fält har fått sitt värde beräknat och får ej ändras."
+            System.Windows.Forms.MessageBox.Show(Meddelande, "Beräknade fält", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
         End If
         If KeyAscii = 0 Then
             eventArgs.Handled = True

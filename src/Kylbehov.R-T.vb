@@ -143,7 +143,7 @@ localerror:
 		If VarorVal = "4" Then
 			If Rumtempändrat = True Then
 				vLoc = "Om du har ändrat rumstemperaturen måste"
-				vLoc = vLoc & Chr(10) & "beräkningen av kylbehovet för Varorna göras om."
+				vLoc = vLoc & vbLf & "beräkningen av kylbehovet för Varorna göras om."
 				MessageBox.Show(vLoc, "Kylbehov för varor", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
 			End If
 		End If

@@ -92,17 +92,17 @@ Partial Friend Class Kylbehov
 		printText = "Copyright 2011, Nils Exempelsson  Tel 08-1234567."
 		mysizeF = e.Graphics.MeasureString(printText, myFont)
 		tomrad4 = mysizeF.Width / 2
-		e.Graphics.DrawString(printText, myFont, Brushes.Black, CInt((tomrad3) - tomrad4), marginTop + 48)
+		e.Graphics.DrawString(printText, myFont, Brushes.Black, tomrad3 - tomrad4, marginTop + 48)
 		' Project is left-aligned and the facility is roughly centred, shifted 20 left. The date
 		' is right-aligned against tomrad2, so all three share one row.
 		e.Graphics.DrawString("Projekt: " & KYLBEH1.Proj, myFont, Brushes.Black, x1qq, marginTop + 80)
 		
 		mysizeF = e.Graphics.MeasureString("Anläggning: " & KYLBEH1.Anl, myFont)
 		tomrad4 = mysizeF.Width / 2
-		e.Graphics.DrawString("Anläggning: " & KYLBEH1.Anl, myFont, Brushes.Black, CInt((tomrad3) - tomrad4 - 20), marginTop + 80)
+		e.Graphics.DrawString("Anläggning: " & KYLBEH1.Anl, myFont, Brushes.Black, tomrad3 - tomrad4 - 20, marginTop + 80)
 		mysizeF = e.Graphics.MeasureString("Datum: " & mätdat, myFont)
 		tomrad4 = mysizeF.Width
-		e.Graphics.DrawString("Datum: " & mätdat, myFont, Brushes.Black, CInt(tomrad2 - tomrad4), marginTop + 80)
+		e.Graphics.DrawString("Datum: " & mätdat, myFont, Brushes.Black, tomrad2 - tomrad4, marginTop + 80)
 		
 		myFont = New System.Drawing.Font("Times New Roman", 14, System.Drawing.FontStyle.Bold)
 		e.Graphics.DrawString("Transmission", myFont, Brushes.Black, x1qq, marginTop + 110)
@@ -204,7 +204,7 @@ Partial Friend Class Kylbehov
 		printText = StringsHelper.Format("Transmissionsvärme: " & QTransmission.Text & " kW", "###0.0")
 		mysizeF = e.Graphics.MeasureString(printText, myFont)
 		tomrad4 = mysizeF.Width
-		e.Graphics.DrawString(printText, myFont, Brushes.Black, CInt(tomrad2 - tomrad4), marginTop + 390)
+		e.Graphics.DrawString(printText, myFont, Brushes.Black, tomrad2 - tomrad4, marginTop + 390)
 		
 		'ventilation
 		myFont = New System.Drawing.Font("Times New Roman", 14, System.Drawing.FontStyle.Bold)
@@ -225,7 +225,7 @@ Partial Friend Class Kylbehov
 		printText = StringsHelper.Format("Ventilationsvärme: " & Ventilationsvärme.Text & " kW", "###0.0")
 		mysizeF = e.Graphics.MeasureString(printText, myFont)
 		tomrad4 = mysizeF.Width
-		e.Graphics.DrawString(printText, myFont, Brushes.Black, CInt(tomrad2 - tomrad4), marginTop + 465)
+		e.Graphics.DrawString(printText, myFont, Brushes.Black, tomrad2 - tomrad4, marginTop + 465)
 		
 		'Behov för varor
 		
@@ -263,12 +263,12 @@ Partial Friend Class Kylbehov
 			printText = StringsHelper.Format(Mogningsvärmevaror.Text & " kW")
 			mysizeF = e.Graphics.MeasureString(printText, myFont)
 			tomrad4 = mysizeF.Width
-			e.Graphics.DrawString(printText, myFont, Brushes.Black, CInt(tomrad2 - tomrad4), marginTop + 515)
+			e.Graphics.DrawString(printText, myFont, Brushes.Black, tomrad2 - tomrad4, marginTop + 515)
 			e.Graphics.DrawString("Nedkylning av varor: ", myFont, Brushes.Black, x2qq, marginTop + 540)
 			printText = StringsHelper.Format(Nedkylningvaror.Text & " kW")
 			mysizeF = e.Graphics.MeasureString(printText, myFont)
 			tomrad4 = mysizeF.Width
-			e.Graphics.DrawString(printText, myFont, Brushes.Black, CInt(tomrad2 - tomrad4), marginTop + 540)
+			e.Graphics.DrawString(printText, myFont, Brushes.Black, tomrad2 - tomrad4, marginTop + 540)
 		End If
 		' This mode prints a four-column table read from the controls of Databa1.DefInstance. Its
 		' rows run down to 740, so extra stays 0 and the total lands at 765.
@@ -325,13 +325,13 @@ Partial Friend Class Kylbehov
 			printText = StringsHelper.Format("Mognadsvärme: " & Mogningsvärmevaror.Text & " kW")
 			mysizeF = e.Graphics.MeasureString(printText, myFont)
 			tomrad4 = mysizeF.Width
-			e.Graphics.DrawString(printText, myFont, Brushes.Black, CInt(tomrad2 - tomrad4), marginTop + 715)
+			e.Graphics.DrawString(printText, myFont, Brushes.Black, tomrad2 - tomrad4, marginTop + 715)
 			
 			
 			printText = StringsHelper.Format("Kylning av varor: " & Nedkylningvaror.Text & " kW")
 			mysizeF = e.Graphics.MeasureString(printText, myFont)
 			tomrad4 = mysizeF.Width
-			e.Graphics.DrawString(printText, myFont, Brushes.Black, CInt(tomrad2 - tomrad4), marginTop + 740)
+			e.Graphics.DrawString(printText, myFont, Brushes.Black, tomrad2 - tomrad4, marginTop + 740)
 		End If
 		
 		
@@ -342,7 +342,7 @@ Partial Friend Class Kylbehov
 		tomrad4 = mysizeF.Width
 		' This row and every one after it add extra, so the rest of the report moves as one block
 		' with the goods section.
-		e.Graphics.DrawString(printText, myFont, Brushes.Black, CInt(tomrad2 - tomrad4), marginTop + extra + 765)
+		e.Graphics.DrawString(printText, myFont, Brushes.Black, tomrad2 - tomrad4, marginTop + extra + 765)
 		
 		myFont = New System.Drawing.Font("Times New Roman", 14, System.Drawing.FontStyle.Bold)
 		e.Graphics.DrawString("Övrig värmeavgivning", myFont, Brushes.Black, x1qq, marginTop + extra + 790)
@@ -364,28 +364,28 @@ Partial Friend Class Kylbehov
 		printText = StringsHelper.Format(Belyseffekt.Text & " kW")
 		mysizeF = e.Graphics.MeasureString(printText, myFont)
 		tomrad4 = mysizeF.Width
-		e.Graphics.DrawString(printText, myFont, Brushes.Black, CInt(tomrad2 - tomrad4), marginTop + extra + 815)
+		e.Graphics.DrawString(printText, myFont, Brushes.Black, tomrad2 - tomrad4, marginTop + extra + 815)
 		e.Graphics.DrawString("Övrigt: ", myFont, Brushes.Black, x2qq, marginTop + extra + 840)
 		printText = StringsHelper.Format(Människor.Text & " kW")
 		mysizeF = e.Graphics.MeasureString(printText, myFont)
 		tomrad4 = mysizeF.Width
-		e.Graphics.DrawString(printText, myFont, Brushes.Black, CInt(tomrad2 - tomrad4), marginTop + extra + 840)
+		e.Graphics.DrawString(printText, myFont, Brushes.Black, tomrad2 - tomrad4, marginTop + extra + 840)
 		e.Graphics.DrawString("Fläktar: ", myFont, Brushes.Black, x2qq, marginTop + extra + 865)
 		printText = StringsHelper.Format(Fläktmotorer.Text & " kW")
 		mysizeF = e.Graphics.MeasureString(printText, myFont)
 		tomrad4 = mysizeF.Width
-		e.Graphics.DrawString(printText, myFont, Brushes.Black, CInt(tomrad2 - tomrad4), marginTop + extra + 865)
+		e.Graphics.DrawString(printText, myFont, Brushes.Black, tomrad2 - tomrad4, marginTop + extra + 865)
 		e.Graphics.DrawString("Avfrostningsvärme: ", myFont, Brushes.Black, x2qq, marginTop + extra + 890)
 		printText = StringsHelper.Format(Avfrostv.Text & " kW")
 		mysizeF = e.Graphics.MeasureString(printText, myFont)
 		tomrad4 = mysizeF.Width
-		e.Graphics.DrawString(printText, myFont, Brushes.Black, CInt(tomrad2 - tomrad4), marginTop + extra + 890)
+		e.Graphics.DrawString(printText, myFont, Brushes.Black, tomrad2 - tomrad4, marginTop + extra + 890)
 		
 		myFont = New System.Drawing.Font("Times New Roman", 14, System.Drawing.FontStyle.Bold)
 		printText = StringsHelper.Format("Övrig värmeavgivning: " & Övrigvärme.Text & " kW")
 		mysizeF = e.Graphics.MeasureString(printText, myFont)
 		tomrad4 = mysizeF.Width
-		e.Graphics.DrawString(printText, myFont, Brushes.Black, CInt(tomrad2 - tomrad4), marginTop + extra + 915)
+		e.Graphics.DrawString(printText, myFont, Brushes.Black, tomrad2 - tomrad4, marginTop + extra + 915)
 		
 		
 		myFont = New System.Drawing.Font("Times New Roman", 14, System.Drawing.FontStyle.Bold)
@@ -399,14 +399,14 @@ Partial Friend Class Kylbehov
 		printText = StringsHelper.Format(Netto.Text & " kW")
 		mysizeF = e.Graphics.MeasureString(printText, myFont)
 		tomrad4 = mysizeF.Width
-		e.Graphics.DrawString(printText, myFont, Brushes.Black, CInt(tomrad2 - tomrad4), marginTop + extra + 965)
+		e.Graphics.DrawString(printText, myFont, Brushes.Black, tomrad2 - tomrad4, marginTop + extra + 965)
 		myFont = New System.Drawing.Font("Times New Roman", 14, System.Drawing.FontStyle.Regular)
 		printText = StringsHelper.Format("Kompressorns drifttid: " & Komptid.Text & " Tim/dygn")
 		e.Graphics.DrawString(printText, myFont, Brushes.Black, x2qq, marginTop + extra + 990)
 		printText = StringsHelper.Format(KYLBEH1.Komptidsumma & " kW")
 		mysizeF = e.Graphics.MeasureString(printText, myFont)
 		tomrad4 = mysizeF.Width
-		e.Graphics.DrawString(printText, myFont, Brushes.Black, CInt(tomrad2 - tomrad4), marginTop + extra + 990)
+		e.Graphics.DrawString(printText, myFont, Brushes.Black, tomrad2 - tomrad4, marginTop + extra + 990)
 		' The row shows the percentage in Säkfaktor and the base value KYLBEH1.säk. The resulting
 		' amount, KYLBEH1.Säksumma, is right-aligned on the same row.
 		printText = StringsHelper.Format("Säkerhetsfaktor: " & Säkfaktor.Text & "% av " & KYLBEH1.säk & " kW")
@@ -414,14 +414,14 @@ Partial Friend Class Kylbehov
 		printText = StringsHelper.Format(KYLBEH1.Säksumma & " kW")
 		mysizeF = e.Graphics.MeasureString(printText, myFont)
 		tomrad4 = mysizeF.Width
-		e.Graphics.DrawString(printText, myFont, Brushes.Black, CInt(tomrad2 - tomrad4), marginTop + extra + 1015)
+		e.Graphics.DrawString(printText, myFont, Brushes.Black, tomrad2 - tomrad4, marginTop + extra + 1015)
 		
 		
 		myFont = New System.Drawing.Font("Times New Roman", 14, System.Drawing.FontStyle.Bold)
 		printText = StringsHelper.Format("Totalt kyleffektbehov för kylrummet: " & Totalt.Text & " kW")
 		mysizeF = e.Graphics.MeasureString(printText, myFont)
 		tomrad4 = mysizeF.Width
-		e.Graphics.DrawString(printText, myFont, Brushes.Black, CInt(tomrad2 - tomrad4), marginTop + extra + 1040)
+		e.Graphics.DrawString(printText, myFont, Brushes.Black, tomrad2 - tomrad4, marginTop + extra + 1040)
 		myFont = New System.Drawing.Font("Times New Roman", 14, System.Drawing.FontStyle.Regular)
 		' With extra = 0 this row starts at 1105 from the top of the page. A4 portrait leaves room
 		' for it, but a shorter printable height, e.g. landscape, cuts off the lower rows because
